@@ -1,4 +1,9 @@
 Partial Public Class CurrencyCalculatorForm
+    Public Sub New()
+        ' One rate per monthly sales tier; a source currency change fills them.
+        Me.commissionRates = New Decimal(4) {}
+        InitializeComponent()
+    End Sub
     ''' <summary>
     ''' Product selling price
     ''' </summary>

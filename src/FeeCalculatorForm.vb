@@ -4,6 +4,13 @@ Partial Public Class FeeCalculatorForm
     Private ReadOnly _settingsForm As SettingsForm
     Private ReadOnly _settingsStore As XmlSettingsStore
 
+    Public Sub New(ByVal settingsForm As SettingsForm, ByVal settingsStore As XmlSettingsStore)
+        _settingsForm = settingsForm
+        _settingsStore = settingsStore
+        InitializeComponent()
+        RefreshPictureFees()
+    End Sub
+
     ''' <summary>
     ''' The value is changed only by clicks on the two radio buttons. Neither starts checked, so the
     ''' item counts as unsold until one is clicked.
@@ -165,7 +172,7 @@ Partial Public Class FeeCalculatorForm
                 Select Case selText
                     Case CharCodeConverter.BoldItemText
                         _tt.ToolTipTitle = "Information" 'Sets the title to the user
-                        _tt.SetToolTip(item, "Hover over the 'Boid' box to bold the item title in search results." & Environment.NewLine & "No fee will be applied.") 'Sets the message 
+                        _tt.SetToolTip(item, "Hover over the 'Bold' box to bold the item title in search results." & Environment.NewLine & "No fee will be applied.") 'Sets the message 
                     Case Else
                         ' Both fee parts are optional. A feature with neither key gets a tooltip
                         ' with an empty message.
@@ -255,7 +262,8 @@ Partial Public Class FeeCalculatorForm
             If overrideListingFeeCheckBox.Checked Then
                 ' Decimal.Parse cannot throw here, because IsListingFeeValid already passed for
                 ' this text when the override is on.
-                listingFeeCalTextBox.Text = FormatAsCurrency(Decimal.Parse(listingFeeCalTextBox.Text))
+                listingFee = Decimal.Parse(listingFeeCalTextBox.Text)
+                listingFeeCalTextBox.Text = FormatAsCurrency(listingFee)
             Else
                 listingFeeCalTextBox.Text = Convert.ToString(FormatAsCurrency(listingFee))
             End If

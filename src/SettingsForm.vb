@@ -8,6 +8,21 @@ Partial Public Class SettingsForm
 
     Private _targetFileName As String
 
+    Public Sub New()
+        SettingsKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(RegistryPath)
+        InitializeComponent()
+
+        ' The controls open on the stored options, since Cancel_Click writes them back. The
+        ' keep/delete prompt of SaveSettings is for the user's clicks, not for opening.
+        MajorSortOU.Checked = FirstOption
+        XmlSort.Checked = SecondOption
+        MiscSortCheckBox.Checked = ThirdOption
+        EnableCCG.Checked = ShowDetails
+        RemoveHandler SaveSettings.CheckedChanged, AddressOf SaveSettings_CheckedChanged
+        SaveSettings.Checked = UseFile
+        AddHandler SaveSettings.CheckedChanged, AddressOf SaveSettings_CheckedChanged
+    End Sub
+
     Public Property TargetFileName() As String
         Get
             Return _targetFileName

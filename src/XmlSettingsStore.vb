@@ -12,6 +12,15 @@ Public NotInheritable Class XmlSettingsStore
 
 #End Region
 
+#Region " Constructor "
+
+    Public Sub New()
+        Me.chtCategories = New Hashtable()
+        Me.chtPayments = New Hashtable()
+    End Sub
+
+#End Region
+
 #Region " Properties "
 
     ''' <summary>
@@ -92,15 +101,19 @@ Public NotInheritable Class XmlSettingsStore
         ' stay in the tables.
         Try
 
+            ' An entry's name is its element's name, and its table the section element around it.
+            Dim strName As String = String.Empty
+            Dim strTable As String = String.Empty
+
             Do While reader.Read()
 
                 Select Case reader.NodeType
 
                     Case XmlNodeType.Element
+                        If reader.Depth = 1 Then strTable = reader.Name Else strName = reader.LocalName
 
                     Case XmlNodeType.Text
                         ' This is an entry to load
-                        Dim strName As String = reader.LocalName
                         Dim decValue As Decimal
 
                         Try
@@ -113,14 +126,14 @@ Public NotInheritable Class XmlSettingsStore
                             Exit Sub
                         End Try
 
-                        If reader.Name = CharCodeConverter.CATEGORY_ENTRY Then
+                        If strTable = CharCodeConverter.CATEGORY_ENTRY Then
                             ' The first value for a name wins, and entries already in the table
                             ' are never replaced, so loading adds to the current rates rather than
                             ' resetting them.
                             If Not Me.chtCategories.Contains(strName) Then
                                 Me.chtCategories(strName) = decValue
                             End If
-                        ElseIf reader.Name = CharCodeConverter.PAYMENT_ENTRY Then
+                        ElseIf strTable = CharCodeConverter.PAYMENT_ENTRY Then
                             If Not Me.chtPayments.Contains(strName) Then
                                 Me.chtPayments(strName) = decValue
                             End If
