@@ -145,11 +145,11 @@ Public Class FeeCalculatorFormTests
 
     <Fact>
     Public Sub PictureLabelsComeFromTheRateFileAndThePictureCount()
-        Assert.Equal("Each picture £0.12, less £0.12 free", Text("_pictureFeesLabel"))
+        Assert.Equal("£0.12 less £0.12", Text("_pictureFeesLabel"))
 
         Box(Of NumericUpDown)("_numberOfPictures").Value = 3D
 
-        Assert.Equal("Picture cost £0.24", Text("_pictureCostLabel"))
+        Assert.Equal("£0.24", Text("_pictureCostLabel"))
     End Sub
 
     <Fact>
