@@ -8,17 +8,17 @@ Public Module FormTestHelpers
 
     Private Const AllMembers As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic
 
-    ''' <summary>The settings form and the store that Sub Main makes, with the shipped rates.</summary>
+    ''' <summary>The settings form as Sub Main makes it.</summary>
     Public Function NewSettingsForm() As SettingsForm
         Dim settings As New SettingsForm()
         settings.TargetFileName = Program.SettingsFileName
         Return settings
     End Function
 
-    ''' <summary>The main screen as Sub Main joins it, shown so that its buttons take clicks.</summary>
-    Public Function NewFeeCalculatorForm(Optional ByVal showDetails As Boolean = True) As FeeCalculatorForm
+    ''' <summary>The main screen as Sub Main joins it, with details on, shown so that its buttons take clicks.</summary>
+    Public Function NewFeeCalculatorForm() As FeeCalculatorForm
         Dim settings As SettingsForm = NewSettingsForm()
-        settings.ShowDetails = showDetails
+        settings.ShowDetails = True
         Dim form As New FeeCalculatorForm(settings, Program.LoadSettingsStore(AppDomain.CurrentDomain.BaseDirectory, settings))
         form.Show()
         Return form
