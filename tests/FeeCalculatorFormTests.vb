@@ -183,7 +183,7 @@ Public Class FeeCalculatorFormTests
         Raise(highlight, "OnMouseEnter", EventArgs.Empty)
 
         Assert.Equal("Highlight", Box(Of ToolTip)("_tt").ToolTipTitle)
-        Assert.Equal("UK site: £2.50" & vbCrLf & "Germany site: £2.00", Box(Of ToolTip)("_tt").GetToolTip(highlight))
+        Assert.Equal("Additional fee: £2.50" & vbCrLf & "Insertion fee: £2.00", Box(Of ToolTip)("_tt").GetToolTip(highlight))
     End Sub
 
     <Fact>

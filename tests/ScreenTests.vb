@@ -6,6 +6,11 @@ Public Class ScreenTests
             about.Show()
 
             Assert.Equal(CharCodeConverter.TitleLabelText, Member(Of Label)(about, "lblTitle").Text)
+            ' Under Mono a label draws no text when one line of its font is taller than the label.
+            For Each name As String In {"lblTitle", "lblVersion", "lblDetails", "lblInfo", "lblFooter"}
+                Dim label As Label = Member(Of Label)(about, name)
+                Assert.True(label.Font.GetHeight() <= label.Height, name)
+            Next
             Assert.NotNull(Member(Of PictureBox)(about, "picLogo").Image)
             Member(Of Button)(about, "btnOK").PerformClick()
 
