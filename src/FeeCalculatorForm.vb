@@ -350,7 +350,7 @@ Partial Public Class FeeCalculatorForm
 
             ' Every picture after the first is charged. With 4 pictures the per-picture fee is
             ' taken 3 times.
-            If Not _addPictures.Checked Then
+            If _addPictures.Checked Then
                 If _numberOfPictures.Value > 1 Then
                     If ItemAuctionType = "United Kingdom eBay" Then
                         pictureFees += DirectCast(_settingsStore.SecondaryValues("pictureShowFee"), Decimal) * (_numberOfPictures.Value - 1)
@@ -374,26 +374,33 @@ Partial Public Class FeeCalculatorForm
                     pictureFees += DirectCast(_settingsStore.SecondaryValues("superSizeFeeDE"), Decimal)
                 End If
             End If
+            If picturePackCheckBox.Checked Then
+                If ItemAuctionType = "United Kingdom eBay" Then
+                    pictureFees += DirectCast(_settingsStore.SecondaryValues("picturePackFee"), Decimal)
+                ElseIf ItemAuctionType = "Germany eBay" Then
+                    pictureFees += DirectCast(_settingsStore.SecondaryValues("picturePackFeeDE"), Decimal)
+                End If
+            End If
 
             ' eBay charges for extra features activated by the auctioneers along with the listing fee's
             extraFeaturesCalTextBox.Text = Convert.ToString(FormatAsCurrency(extraFeatures + pictureFees))
 
             ' The final value fee is applied on the winning bid
             If _isItemSold Then
-                ' The band is picked from the pack total, but each formula is worked on the single
-                ' StartingAmount. For one UK item at 100.00 the fee is 0.8982 + 2.3994 + (100 -
-                ' 49.99) * 0.04 = 5.298.
+                ' The band is picked from the pack total, and each formula is worked on that total.
+                ' For one UK item at 100.00 the fee is 0.8982 + 2.3994 + (100 - 49.99) * 0.04 =
+                ' 5.298.
                 If amount >= 500 Then
-                    finalValueFee = 0.8982D + (20.399D + (StartingAmount - 499.99D) * 0.02D)
+                    finalValueFee = 0.8982D + (20.399D + (amount - 499.99D) * 0.02D)
                 ElseIf amount >= 50 And amount <= 499.99D Then
-                    finalValueFee = 0.8982D + (2.3994D + (StartingAmount - 49.99D) * 0.04D)
+                    finalValueFee = 0.8982D + (2.3994D + (amount - 49.99D) * 0.04D)
                 ElseIf amount >= 10 And amount <= 49.99D Then
-                    finalValueFee = 0.8982D + (StartingAmount - 9.99D) * 0.06D
+                    finalValueFee = 0.8982D + (amount - 9.99D) * 0.06D
                 ElseIf amount >= 5 And amount <= 9.99D Then
-                    finalValueFee = 0.499D + (StartingAmount - 4.99D) * 0.08D
+                    finalValueFee = 0.499D + (amount - 4.99D) * 0.08D
                 ElseIf amount >= 0.01D And amount <= 4.99D Then
-                    ' In the lowest band the fee is a flat tenth of the bid, so 3.00 gives 0.30.
-                    finalValueFee = StartingAmount * 0.1D
+                    ' In the lowest band the fee is a flat tenth of the total, so 3.00 gives 0.30.
+                    finalValueFee = amount * 0.1D
                 End If
             End If
 

@@ -507,7 +507,7 @@ Public NotInheritable Class ListingFeeCalculator
                     If m_ProductPrice >= 600D Then
                         ShippingFees += 12.673575D + ((m_ProductPrice - 599.99D) * 0.01D)
                     ElseIf m_ProductPrice >= 300D And m_ProductPrice <= 599.99D Then
-                        ShippingFees += 8.173725D + ((m_ProductPrice - 299.9D) * 0.015D)
+                        ShippingFees += 8.173725D + ((m_ProductPrice - 299.99D) * 0.015D)
                     ElseIf m_ProductPrice >= 200D And m_ProductPrice <= 299.99D Then
                         ShippingFees += 6.173925D + ((m_ProductPrice - 199.99D) * 0.02D)
                     ElseIf m_ProductPrice >= 100D And m_ProductPrice <= 199.99D Then
@@ -540,7 +540,7 @@ Public NotInheritable Class ListingFeeCalculator
                     If m_ProductPrice >= 600D Then
                         ShippingFees += 12.673575D + ((m_ProductPrice - 599.99D) * 0.01D)
                     ElseIf m_ProductPrice >= 300D And m_ProductPrice <= 599.99D Then
-                        ShippingFees += 8.173725D + ((m_ProductPrice - 299.9D) * 0.015D)
+                        ShippingFees += 8.173725D + ((m_ProductPrice - 299.99D) * 0.015D)
                     ElseIf m_ProductPrice >= 200D And m_ProductPrice <= 299.99D Then
                         ShippingFees += 6.173925D + ((m_ProductPrice - 199.99D) * 0.02D)
                     ElseIf m_ProductPrice >= 100D And m_ProductPrice <= 199.99D Then

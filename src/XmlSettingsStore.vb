@@ -117,13 +117,14 @@ Public NotInheritable Class XmlSettingsStore
                         Dim decValue As Decimal
 
                         Try
-                            ' The text is read as an XML number, so it does not depend on the
-                            ' current culture, then converted to Decimal; for example "0.05"
-                            ' becomes 0.05D.
-                            decValue = CDec(XmlConvert.ToDouble(reader.Value))
+                            ' The text is read as an XML decimal, so it does not depend on the
+                            ' current culture; for example "0.05" becomes 0.05D.
+                            decValue = XmlConvert.ToDecimal(reader.Value)
                         Catch ex As FormatException
                             ' Invalid file
-                            Exit Sub
+                            Throw New XmlException(ex.Message, ex)
+                        Catch ex As OverflowException
+                            Throw New XmlException(ex.Message, ex)
                         End Try
 
                         If strTable = CharCodeConverter.CATEGORY_ENTRY Then

@@ -82,9 +82,10 @@ Public Class FeeCalculatorFormTests
 
     <Fact>
     Public Sub ItemsPerPackChooseTheBand()
-        Calculate(20D, items:=3, sold:=False)
+        Calculate(20D, items:=3)
 
         Assert.Equal("0.09", Text("listingFeeCalTextBox"))
+        Assert.Equal("3.70", Text("finalValueFeeCalTextBox"))
     End Sub
 
 #End Region
@@ -161,6 +162,26 @@ Public Class FeeCalculatorFormTests
 
         Assert.False(Box(Of Panel)("_p").Enabled)
         Assert.False(Box(Of CheckBox)("pictureShowCheckBox").Checked)
+    End Sub
+
+    <Fact>
+    Public Sub PicturesAfterTheFirstAreChargedOnlyWhenPicturesAreAdded()
+        Box(Of NumericUpDown)("_numberOfPictures").Value = 4D
+        Calculate(100D, sold:=False)
+        Assert.Equal("0.00", Text("extraFeaturesCalTextBox"))
+
+        Tick("_addPictures")
+        Calculate(100D, sold:=False)
+
+        Assert.Equal("0.36", Text("extraFeaturesCalTextBox"))
+    End Sub
+
+    <Fact>
+    Public Sub PicturePackFeeIsCharged()
+        Tick("_addPictures", "picturePackCheckBox")
+        Calculate(100D, site:=1, sold:=False)
+
+        Assert.Equal("1.20", Text("extraFeaturesCalTextBox"))
     End Sub
 
     <Fact>

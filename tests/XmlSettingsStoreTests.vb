@@ -39,7 +39,7 @@ Public Class XmlSettingsStoreTests
         For Each key As String In {"picturePresentationFee", "freePictureLimit"}
             Assert.IsType(Of Decimal)(store.PrimaryValues(key))
         Next
-        For Each fee As String In {"boldFee", "highLightFee", "subtitleFee", "listingDesignerFee", "scheduledListingFee", "pictureShowFee", "pictureShowFullScaleFee", "superSizeFee"}
+        For Each fee As String In {"boldFee", "highLightFee", "subtitleFee", "listingDesignerFee", "scheduledListingFee", "pictureShowFee", "pictureShowFullScaleFee", "superSizeFee", "picturePackFee"}
             Assert.IsType(Of Decimal)(store.SecondaryValues(fee))
             Assert.IsType(Of Decimal)(store.SecondaryValues(fee & "DE"))
         Next
