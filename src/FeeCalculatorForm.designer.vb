@@ -63,13 +63,13 @@ Partial Class FeeCalculatorForm
     Friend boldCheckBox As System.Windows.Forms.CheckBox
 
 #End Region
-    Private _ep As System.Windows.Forms.ErrorProvider
-    Private _numofitems As System.Windows.Forms.NumericUpDown
-    Private _tt As System.Windows.Forms.ToolTip
-    Private _sb As System.Windows.Forms.NumericUpDown
-    Private _ps As System.Windows.Forms.NumericUpDown
+    Private _errorProvider As System.Windows.Forms.ErrorProvider
+    Private _numberOfItems As System.Windows.Forms.NumericUpDown
+    Private _toolTip As System.Windows.Forms.ToolTip
+    Private _startingBid As System.Windows.Forms.NumericUpDown
+    Private _postage As System.Windows.Forms.NumericUpDown
     Friend groupBox7 As System.Windows.Forms.GroupBox
-    Private _p As System.Windows.Forms.Panel
+    Private _picturePanel As System.Windows.Forms.Panel
     Friend picturePackCheckBox As System.Windows.Forms.CheckBox
     Friend superSizeImageCheckBox As System.Windows.Forms.CheckBox
     Friend pictureShowCheckBox As System.Windows.Forms.CheckBox
@@ -82,10 +82,10 @@ Partial Class FeeCalculatorForm
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FeeCalculatorForm))
-        Me._numofitems = New System.Windows.Forms.NumericUpDown()
+        Me._numberOfItems = New System.Windows.Forms.NumericUpDown()
         Me.labelNumberOfItems = New System.Windows.Forms.Label()
         Me.GroupBox5 = New System.Windows.Forms.GroupBox()
-        Me._ps = New System.Windows.Forms.NumericUpDown()
+        Me._postage = New System.Windows.Forms.NumericUpDown()
         Me.parcelForcePricesLinkLabel = New System.Windows.Forms.LinkLabel()
         Me.royalMailPricesLinkLabel = New System.Windows.Forms.LinkLabel()
         Me.labelCurrency4 = New System.Windows.Forms.Label()
@@ -126,48 +126,48 @@ Partial Class FeeCalculatorForm
         Me.galleryCheckBox = New System.Windows.Forms.CheckBox()
         Me.usingSellerManagerProCheckBox = New System.Windows.Forms.CheckBox()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
-        Me._sb = New System.Windows.Forms.NumericUpDown()
+        Me._startingBid = New System.Windows.Forms.NumericUpDown()
         Me.labelCurrency1 = New System.Windows.Forms.Label()
         Me.itemSoldRadioButton = New System.Windows.Forms.RadioButton()
         Me.itemNotSoldRadioButton = New System.Windows.Forms.RadioButton()
         Me.labelStartingBid = New System.Windows.Forms.Label()
         Me.calculateButton = New System.Windows.Forms.Button()
-        Me._ep = New System.Windows.Forms.ErrorProvider(Me.components)
-        Me._tt = New System.Windows.Forms.ToolTip(Me.components)
+        Me._errorProvider = New System.Windows.Forms.ErrorProvider(Me.components)
+        Me._toolTip = New System.Windows.Forms.ToolTip(Me.components)
         Me.groupBox7 = New System.Windows.Forms.GroupBox()
         Me._pictureCostLabel = New System.Windows.Forms.Label()
         Me._pictureFeesLabel = New System.Windows.Forms.Label()
-        Me._p = New System.Windows.Forms.Panel()
+        Me._picturePanel = New System.Windows.Forms.Panel()
         Me.picturePackCheckBox = New System.Windows.Forms.CheckBox()
         Me.superSizeImageCheckBox = New System.Windows.Forms.CheckBox()
         Me.pictureShowCheckBox = New System.Windows.Forms.CheckBox()
         Me._label = New System.Windows.Forms.Label()
         Me._addPictures = New System.Windows.Forms.CheckBox()
         Me._numberOfPictures = New System.Windows.Forms.NumericUpDown()
-        CType(Me._numofitems, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me._numberOfItems, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox5.SuspendLayout()
-        CType(Me._ps, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me._postage, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox6.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
-        CType(Me._sb, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me._ep, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me._startingBid, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me._errorProvider, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.groupBox7.SuspendLayout()
-        Me._p.SuspendLayout()
+        Me._picturePanel.SuspendLayout()
         CType(Me._numberOfPictures, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        '_numofitems
+        '_numberOfItems
         '
-        Me._numofitems.Location = New System.Drawing.Point(113, 47)
-        Me._numofitems.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
-        Me._numofitems.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
-        Me._numofitems.Name = "numberOfItemsNumericUpDown"
-        Me._numofitems.Size = New System.Drawing.Size(71, 20)
-        Me._numofitems.TabIndex = 23
-        Me._numofitems.ThousandsSeparator = True
-        Me._numofitems.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        Me._numberOfItems.Location = New System.Drawing.Point(113, 47)
+        Me._numberOfItems.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
+        Me._numberOfItems.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me._numberOfItems.Name = "numberOfItemsNumericUpDown"
+        Me._numberOfItems.Size = New System.Drawing.Size(71, 20)
+        Me._numberOfItems.TabIndex = 23
+        Me._numberOfItems.ThousandsSeparator = True
+        Me._numberOfItems.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'labelNumberOfItems
         '
@@ -181,7 +181,7 @@ Partial Class FeeCalculatorForm
         '
         'GroupBox5
         '
-        Me.GroupBox5.Controls.Add(Me._ps)
+        Me.GroupBox5.Controls.Add(Me._postage)
         Me.GroupBox5.Controls.Add(Me.parcelForcePricesLinkLabel)
         Me.GroupBox5.Controls.Add(Me.royalMailPricesLinkLabel)
         Me.GroupBox5.Controls.Add(Me.labelCurrency4)
@@ -193,17 +193,17 @@ Partial Class FeeCalculatorForm
         Me.GroupBox5.TabStop = False
         Me.GroupBox5.Text = "Postage & Packing amount"
         '
-        '_ps
+        '_postage
         '
-        Me._ps.DecimalPlaces = 2
-        Me._ps.Increment = New Decimal(New Integer() {1, 0, 0, 131072})
-        Me._ps.Location = New System.Drawing.Point(123, 24)
-        Me._ps.Maximum = New Decimal(New Integer() {10000000, 0, 0, 0})
-        Me._ps.Name = "startingBidNumericUpDown"
-        Me._ps.Size = New System.Drawing.Size(104, 20)
-        Me._ps.TabIndex = 14
-        Me._ps.ThousandsSeparator = True
-        AddHandler Me._ps.Validating, New System.ComponentModel.CancelEventHandler(AddressOf Me.postage_Validating)
+        Me._postage.DecimalPlaces = 2
+        Me._postage.Increment = New Decimal(New Integer() {1, 0, 0, 131072})
+        Me._postage.Location = New System.Drawing.Point(123, 24)
+        Me._postage.Maximum = New Decimal(New Integer() {10000000, 0, 0, 0})
+        Me._postage.Name = "postageNumericUpDown"
+        Me._postage.Size = New System.Drawing.Size(104, 20)
+        Me._postage.TabIndex = 14
+        Me._postage.ThousandsSeparator = True
+        AddHandler Me._postage.Validating, New System.ComponentModel.CancelEventHandler(AddressOf Me.postage_Validating)
         '
         'parcelForcePricesLinkLabel
         '
@@ -323,7 +323,7 @@ Partial Class FeeCalculatorForm
         Me.overrideListingFeeCheckBox.Size = New System.Drawing.Size(120, 17)
         Me.overrideListingFeeCheckBox.TabIndex = 59
         Me.overrideListingFeeCheckBox.Text = "Override listing fee"
-        Me._tt.SetToolTip(Me.overrideListingFeeCheckBox, "Used for testing eBay's listing fee.")
+        Me._toolTip.SetToolTip(Me.overrideListingFeeCheckBox, "Used for testing eBay's listing fee.")
         Me.overrideListingFeeCheckBox.UseVisualStyleBackColor = True
         AddHandler Me.overrideListingFeeCheckBox.CheckedChanged, New System.EventHandler(AddressOf Me.EnableListingCosts)
         '
@@ -662,9 +662,9 @@ Partial Class FeeCalculatorForm
         '
         'GroupBox2
         '
-        Me.GroupBox2.Controls.Add(Me._numofitems)
+        Me.GroupBox2.Controls.Add(Me._numberOfItems)
         Me.GroupBox2.Controls.Add(Me.labelNumberOfItems)
-        Me.GroupBox2.Controls.Add(Me._sb)
+        Me.GroupBox2.Controls.Add(Me._startingBid)
         Me.GroupBox2.Controls.Add(Me.labelCurrency1)
         Me.GroupBox2.Controls.Add(Me.itemSoldRadioButton)
         Me.GroupBox2.Controls.Add(Me.itemNotSoldRadioButton)
@@ -676,17 +676,17 @@ Partial Class FeeCalculatorForm
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "Before Auction"
         '
-        '_sb
+        '_startingBid
         '
-        Me._sb.DecimalPlaces = 2
-        Me._sb.Increment = New Decimal(New Integer() {1, 0, 0, 131072})
-        Me._sb.Location = New System.Drawing.Point(113, 17)
-        Me._sb.Maximum = New Decimal(New Integer() {10000000, 0, 0, 0})
-        Me._sb.Name = "postageAmountCalTextBox"
-        Me._sb.Size = New System.Drawing.Size(104, 20)
-        Me._sb.TabIndex = 23
-        Me._sb.ThousandsSeparator = True
-        AddHandler Me._sb.Validating, New System.ComponentModel.CancelEventHandler(AddressOf Me.startingBid_Validating)
+        Me._startingBid.DecimalPlaces = 2
+        Me._startingBid.Increment = New Decimal(New Integer() {1, 0, 0, 131072})
+        Me._startingBid.Location = New System.Drawing.Point(113, 17)
+        Me._startingBid.Maximum = New Decimal(New Integer() {10000000, 0, 0, 0})
+        Me._startingBid.Name = "startingBidNumericUpDown"
+        Me._startingBid.Size = New System.Drawing.Size(104, 20)
+        Me._startingBid.TabIndex = 23
+        Me._startingBid.ThousandsSeparator = True
+        AddHandler Me._startingBid.Validating, New System.ComponentModel.CancelEventHandler(AddressOf Me.startingBid_Validating)
         '
         'labelCurrency1
         '
@@ -746,19 +746,19 @@ Partial Class FeeCalculatorForm
         Me.calculateButton.Text = "&Calculate"
         AddHandler Me.calculateButton.Click, New System.EventHandler(AddressOf Me.CalculateFees)
         '
-        '_ep
+        '_errorProvider
         '
-        Me._ep.ContainerControl = Me
+        Me._errorProvider.ContainerControl = Me
         '
-        '_tt
+        '_toolTip
         '
-        Me._tt.IsBalloon = True
+        Me._toolTip.IsBalloon = True
         '
         'groupBox7
         '
         Me.groupBox7.Controls.Add(Me._pictureCostLabel)
         Me.groupBox7.Controls.Add(Me._pictureFeesLabel)
-        Me.groupBox7.Controls.Add(Me._p)
+        Me.groupBox7.Controls.Add(Me._picturePanel)
         Me.groupBox7.Controls.Add(Me._label)
         Me.groupBox7.Controls.Add(Me._addPictures)
         Me.groupBox7.Controls.Add(Me._numberOfPictures)
@@ -774,7 +774,7 @@ Partial Class FeeCalculatorForm
         Me._pictureCostLabel.AutoSize = True
         Me._pictureCostLabel.ForeColor = System.Drawing.Color.Blue
         Me._pictureCostLabel.Location = New System.Drawing.Point(119, 61)
-        Me._pictureCostLabel.Name = "_totalCostOfAuction"
+        Me._pictureCostLabel.Name = "pictureCostLabel"
         Me._pictureCostLabel.Size = New System.Drawing.Size(46, 13)
         Me._pictureCostLabel.TabIndex = 28
         Me._pictureCostLabel.Text = "label1"
@@ -783,21 +783,21 @@ Partial Class FeeCalculatorForm
         '
         Me._pictureFeesLabel.AutoSize = True
         Me._pictureFeesLabel.Location = New System.Drawing.Point(88, 43)
-        Me._pictureFeesLabel.Name = "estimatedNumberOfDays"
+        Me._pictureFeesLabel.Name = "pictureFeesLabel"
         Me._pictureFeesLabel.Size = New System.Drawing.Size(93, 13)
         Me._pictureFeesLabel.TabIndex = 27
         Me._pictureFeesLabel.Text = "Estimated no. days"
         '
-        '_p
+        '_picturePanel
         '
-        Me._p.Controls.Add(Me.picturePackCheckBox)
-        Me._p.Controls.Add(Me.superSizeImageCheckBox)
-        Me._p.Controls.Add(Me.pictureShowCheckBox)
-        Me._p.Enabled = False
-        Me._p.Location = New System.Drawing.Point(6, 89)
-        Me._p.Name = "panel1"
-        Me._p.Size = New System.Drawing.Size(116, 69)
-        Me._p.TabIndex = 23
+        Me._picturePanel.Controls.Add(Me.picturePackCheckBox)
+        Me._picturePanel.Controls.Add(Me.superSizeImageCheckBox)
+        Me._picturePanel.Controls.Add(Me.pictureShowCheckBox)
+        Me._picturePanel.Enabled = False
+        Me._picturePanel.Location = New System.Drawing.Point(6, 89)
+        Me._picturePanel.Name = "panel1"
+        Me._picturePanel.Size = New System.Drawing.Size(116, 69)
+        Me._picturePanel.TabIndex = 23
         '
         'picturePackCheckBox
         '
@@ -847,7 +847,7 @@ Partial Class FeeCalculatorForm
         Me._addPictures.AutoSize = True
         Me._addPictures.ForeColor = System.Drawing.Color.DeepPink
         Me._addPictures.Location = New System.Drawing.Point(9, 17)
-        Me._addPictures.Name = "displayTimeCheckBox"
+        Me._addPictures.Name = "addPicturesCheckBox"
         Me._addPictures.Size = New System.Drawing.Size(134, 17)
         Me._addPictures.TabIndex = 15
         Me._addPictures.Text = "Add Pictures to  Listing"
@@ -887,10 +887,10 @@ Partial Class FeeCalculatorForm
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "Fee Calculator - manually"
         Me.TopMost = True
-        CType(Me._numofitems, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me._numberOfItems, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox5.ResumeLayout(False)
         Me.GroupBox5.PerformLayout()
-        CType(Me._ps, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me._postage, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox6.ResumeLayout(False)
         Me.GroupBox6.PerformLayout()
@@ -898,12 +898,12 @@ Partial Class FeeCalculatorForm
         Me.GroupBox3.PerformLayout()
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox2.PerformLayout()
-        CType(Me._sb, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me._ep, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me._startingBid, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me._errorProvider, System.ComponentModel.ISupportInitialize).EndInit()
         Me.groupBox7.ResumeLayout(False)
         Me.groupBox7.PerformLayout()
-        Me._p.ResumeLayout(False)
-        Me._p.PerformLayout()
+        Me._picturePanel.ResumeLayout(False)
+        Me._picturePanel.PerformLayout()
         CType(Me._numberOfPictures, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 

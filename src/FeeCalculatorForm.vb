@@ -25,19 +25,19 @@ Partial Public Class FeeCalculatorForm
 
     Private Property PostageFee() As Decimal
         Get
-            Return Me._ps.Value
+            Return Me._postage.Value
         End Get
         Set(ByVal value As Decimal)
-            Me._ps.Value = value
+            Me._postage.Value = value
         End Set
     End Property
 
     Private Property StartingAmount() As Decimal
         Get
-            Return Me._sb.Value
+            Return Me._startingBid.Value
         End Get
         Set(ByVal value As Decimal)
-            Me._sb.Value = value
+            Me._startingBid.Value = value
         End Set
     End Property
 
@@ -57,11 +57,11 @@ Partial Public Class FeeCalculatorForm
         Dim output As Boolean = False
 
         ' Do not allow zero bids.
-        If _sb.Value = 0 Then
-            _ep.SetError(_sb, CharCodeConverter.ZeroBidError)
+        If _startingBid.Value = 0 Then
+            _errorProvider.SetError(_startingBid, CharCodeConverter.ZeroBidError)
         Else
-            _ep.SetError(_sb, "")
-            StartingAmount = _sb.Value
+            _errorProvider.SetError(_startingBid, "")
+            StartingAmount = _startingBid.Value
 
             output = True
         End If
@@ -76,8 +76,8 @@ Partial Public Class FeeCalculatorForm
     Private Function IsPostageAmountValid() As Boolean
         ' May be used later on to apply rules
         '   e.g. postage cannot be greater than x value
-        _ep.SetError(_ps, "")
-        PostageFee = _ps.Value
+        _errorProvider.SetError(_postage, "")
+        PostageFee = _postage.Value
 
         ' Postage is always accepted, and any earlier error icon on the postage box is cleared.
         Return True
@@ -93,13 +93,13 @@ Partial Public Class FeeCalculatorForm
         Dim amount As Decimal ' dummy variable. Used by TryParse function
         If overrideListingFeeCheckBox.Checked Then
             If String.IsNullOrEmpty(listingFeeCalTextBox.Text) Then
-                _ep.SetError(listingFeeCalTextBox, CharCodeConverter.ListingFeeRequiredError)
+                _errorProvider.SetError(listingFeeCalTextBox, CharCodeConverter.ListingFeeRequiredError)
             ElseIf Not Decimal.TryParse(listingFeeCalTextBox.Text, amount) Then
-                _ep.SetError(listingFeeCalTextBox, CharCodeConverter.ListingFeeFormatError)
+                _errorProvider.SetError(listingFeeCalTextBox, CharCodeConverter.ListingFeeFormatError)
             ElseIf Decimal.Parse(listingFeeCalTextBox.Text) < 0 Then
-                _ep.SetError(listingFeeCalTextBox, CharCodeConverter.ListingFeeNegativeError)
+                _errorProvider.SetError(listingFeeCalTextBox, CharCodeConverter.ListingFeeNegativeError)
             Else
-                _ep.SetError(listingFeeCalTextBox, "")
+                _errorProvider.SetError(listingFeeCalTextBox, "")
 
                 output = True
             End If
@@ -125,8 +125,8 @@ Partial Public Class FeeCalculatorForm
 
         ' Tooltips from the previously hovered control are cleared, so only the current control's
         ' text remains.
-        _tt.RemoveAll()
-        _tt.ReshowDelay = 500
+        _toolTip.RemoveAll()
+        _toolTip.ReshowDelay = 500
 
         ' The sender must be a Control, because item is used without a null check.
         Dim item As Control = TryCast(sender, Control)
@@ -162,17 +162,17 @@ Partial Public Class FeeCalculatorForm
                 Finally
                     ' The Finally runs on both paths, so a combo entry that matches neither case
                     ' still shows its balloon, with both costs at zero.
-                    _tt.ToolTipTitle = cmb.SelectedItem.ToString()
-                    _tt.SetToolTip(item, ".")
+                    _toolTip.ToolTipTitle = cmb.SelectedItem.ToString()
+                    _toolTip.SetToolTip(item, ".")
                     'Sets the message and displays it to the user
-                    _tt.Show(CharCodeConverter.InstallationCostCaption & String.Format(CharCodeConverter.InstallationCostFormat, install) & CharCodeConverter.InsertionCostCaption & String.Format(CharCodeConverter.InsertionCostFormat, insert), item, 2500)
+                    _toolTip.Show(CharCodeConverter.InstallationCostCaption & String.Format(CharCodeConverter.InstallationCostFormat, install) & CharCodeConverter.InsertionCostCaption & String.Format(CharCodeConverter.InsertionCostFormat, insert), item, 2500)
                 End Try
             Case Else
                 Dim value As String = ""
                 Select Case selText
                     Case CharCodeConverter.BoldItemText
-                        _tt.ToolTipTitle = "Information" 'Sets the title to the user
-                        _tt.SetToolTip(item, "Hover over the 'Bold' box to bold the item title in search results." & Environment.NewLine & "No fee will be applied.") 'Sets the message 
+                        _toolTip.ToolTipTitle = "Information" 'Sets the title to the user
+                        _toolTip.SetToolTip(item, "Hover over the 'Bold' box to bold the item title in search results." & Environment.NewLine & "No fee will be applied.") 'Sets the message 
                     Case Else
                         ' Both fee parts are optional. A feature with neither key gets a tooltip
                         ' with an empty message.
@@ -183,9 +183,9 @@ Partial Public Class FeeCalculatorForm
                             value = value & CharCodeConverter.InsertionFeeCaption & String.Format(CharCodeConverter.InsertionFeeFormat, _settingsStore.SecondaryValues(itemName & CharCodeConverter.InsertionFeeKeySuffix))
                         End If
                         'Sets the title of user as the name of checkbox
-                        _tt.ToolTipTitle = item.Text
+                        _toolTip.ToolTipTitle = item.Text
                         'Sets the strings as a message and displays it to the user
-                        _tt.SetToolTip(item, value)
+                        _toolTip.SetToolTip(item, value)
                 End Select
         End Select
     End Sub
@@ -217,7 +217,7 @@ Partial Public Class FeeCalculatorForm
             ' The bands below are chosen from the total across all items in the pack. For example,
             ' 3 items at 20.00 give 60.00, which falls in the 50 to 499.99 band, so the UK listing
             ' fee is 0.09.
-            amount = StartingAmount * _numofitems.Value
+            amount = StartingAmount * _numberOfItems.Value
             listingFee = 0
             pictureFees = 0
             extraFeatures = 0
@@ -421,9 +421,9 @@ Partial Public Class FeeCalculatorForm
                 ' The amount user gets after deducting eBay fees from the profit 
                 netProfitCalTextBox.Text = Convert.ToString(FormatAsCurrency(0 - totalFees))
             Else
-                grossProfitCalTextBox.Text = Convert.ToString(FormatAsCurrency(StartingAmount * _numofitems.Value))
+                grossProfitCalTextBox.Text = Convert.ToString(FormatAsCurrency(StartingAmount * _numberOfItems.Value))
                 ' The amount user gets after deducting eBay fees from the profit
-                netProfitCalTextBox.Text = Convert.ToString(FormatAsCurrency(StartingAmount * _numofitems.Value - totalFees))
+                netProfitCalTextBox.Text = Convert.ToString(FormatAsCurrency(StartingAmount * _numberOfItems.Value - totalFees))
             End If
         End If
     End Sub
@@ -483,7 +483,7 @@ Partial Public Class FeeCalculatorForm
 
     Private Sub addPicturesCheckBox_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
         If Not _addPictures.Checked Then
-            For Each ctrl As Control In _p.Controls
+            For Each ctrl As Control In _picturePanel.Controls
                 Dim chk As CheckBox = TryCast(ctrl, CheckBox)
                 If ctrl IsNot Nothing Then
                     If chk IsNot Nothing Then
@@ -491,9 +491,9 @@ Partial Public Class FeeCalculatorForm
                     End If
                 End If
             Next
-            _p.Enabled = False
+            _picturePanel.Enabled = False
         Else
-            _p.Enabled = True
+            _picturePanel.Enabled = True
         End If
     End Sub
 

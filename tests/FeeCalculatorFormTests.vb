@@ -24,8 +24,8 @@ Public Class FeeCalculatorFormTests
     ''' <summary>Fills the bid, site, sale and pack, clicks Calculate and returns the caption of the MessageBox it showed, if any.</summary>
     Private Function Calculate(ByVal bid As Decimal, Optional ByVal site As Integer = 0, Optional ByVal sold As Boolean = True, Optional ByVal items As Integer = 1) As String
         Box(Of ComboBox)("auctionTypeComboBox").SelectedIndex = site
-        Box(Of NumericUpDown)("_sb").Value = bid
-        Box(Of NumericUpDown)("_numofitems").Value = items
+        Box(Of NumericUpDown)("_startingBid").Value = bid
+        Box(Of NumericUpDown)("_numberOfItems").Value = items
         Box(Of RadioButton)(If(sold, "itemSoldRadioButton", "itemNotSoldRadioButton")).PerformClick()
         Return CloseMessageBox(Sub() Box(Of Button)("calculateButton").PerformClick())
     End Function
@@ -95,7 +95,7 @@ Public Class FeeCalculatorFormTests
     <Fact>
     Public Sub ZeroStartingBidIsFlaggedOnTheBidBox()
         Assert.Equal(CharCodeConverter.ValidationErrorTitle, Calculate(0D))
-        Assert.Equal(CharCodeConverter.ZeroBidError, Box(Of ErrorProvider)("_ep").GetError(Box(Of Control)("_sb")))
+        Assert.Equal(CharCodeConverter.ZeroBidError, Box(Of ErrorProvider)("_errorProvider").GetError(Box(Of Control)("_startingBid")))
     End Sub
 
     <Theory>
@@ -107,7 +107,7 @@ Public Class FeeCalculatorFormTests
         Box(Of TextBox)("listingFeeCalTextBox").Text = fee
 
         Assert.Equal(CharCodeConverter.ValidationErrorTitle, Calculate(100D))
-        Assert.Equal(expectedError, Box(Of ErrorProvider)("_ep").GetError(Box(Of Control)("listingFeeCalTextBox")))
+        Assert.Equal(expectedError, Box(Of ErrorProvider)("_errorProvider").GetError(Box(Of Control)("listingFeeCalTextBox")))
     End Sub
 
     <Fact>
@@ -127,7 +127,7 @@ Public Class FeeCalculatorFormTests
     <Fact>
     Public Sub ClearAllUnticksBoxesAndResetsResults()
         Tick("boldCheckBox", "_addPictures")
-        Box(Of NumericUpDown)("_ps").Value = 2D
+        Box(Of NumericUpDown)("_postage").Value = 2D
         Calculate(100D)
 
         Box(Of Button)("clearAllButton").PerformClick()
@@ -136,8 +136,8 @@ Public Class FeeCalculatorFormTests
         Assert.False(Box(Of CheckBox)("_addPictures").Checked)
         Assert.Equal("0.00", Text("totalEbayFeesCalTextBox"))
         Assert.Equal("0.00", Text("netProfitCalTextBox"))
-        Assert.Equal(0D, Box(Of NumericUpDown)("_sb").Value)
-        Assert.Equal(0D, Box(Of NumericUpDown)("_ps").Value)
+        Assert.Equal(0D, Box(Of NumericUpDown)("_startingBid").Value)
+        Assert.Equal(0D, Box(Of NumericUpDown)("_postage").Value)
     End Sub
 
 #End Region
@@ -156,11 +156,11 @@ Public Class FeeCalculatorFormTests
     <Fact>
     Public Sub AddPicturesEnablesThePicturePanel()
         Tick("_addPictures", "pictureShowCheckBox")
-        Assert.True(Box(Of Panel)("_p").Enabled)
+        Assert.True(Box(Of Panel)("_picturePanel").Enabled)
 
         Box(Of CheckBox)("_addPictures").Checked = False
 
-        Assert.False(Box(Of Panel)("_p").Enabled)
+        Assert.False(Box(Of Panel)("_picturePanel").Enabled)
         Assert.False(Box(Of CheckBox)("pictureShowCheckBox").Checked)
     End Sub
 
@@ -203,8 +203,8 @@ Public Class FeeCalculatorFormTests
         Dim highlight As CheckBox = Box(Of CheckBox)("highlightCheckBox")
         Raise(highlight, "OnMouseEnter", EventArgs.Empty)
 
-        Assert.Equal("Highlight", Box(Of ToolTip)("_tt").ToolTipTitle)
-        Assert.Equal("Additional fee: £2.50" & vbCrLf & "Insertion fee: £2.00", Box(Of ToolTip)("_tt").GetToolTip(highlight))
+        Assert.Equal("Highlight", Box(Of ToolTip)("_toolTip").ToolTipTitle)
+        Assert.Equal("Additional fee: £2.50" & vbCrLf & "Insertion fee: £2.00", Box(Of ToolTip)("_toolTip").GetToolTip(highlight))
     End Sub
 
     <Fact>
@@ -213,7 +213,7 @@ Public Class FeeCalculatorFormTests
         Dim highlight As CheckBox = Box(Of CheckBox)("highlightCheckBox")
         Raise(highlight, "OnMouseEnter", EventArgs.Empty)
 
-        Assert.Equal(String.Empty, Box(Of ToolTip)("_tt").GetToolTip(highlight))
+        Assert.Equal(String.Empty, Box(Of ToolTip)("_toolTip").GetToolTip(highlight))
     End Sub
 
     <Fact>
@@ -221,8 +221,8 @@ Public Class FeeCalculatorFormTests
         Dim bold As CheckBox = Box(Of CheckBox)("boldCheckBox")
         Raise(bold, "OnMouseEnter", EventArgs.Empty)
 
-        Assert.Equal("Information", Box(Of ToolTip)("_tt").ToolTipTitle)
-        Assert.EndsWith("No fee will be applied.", Box(Of ToolTip)("_tt").GetToolTip(bold))
+        Assert.Equal("Information", Box(Of ToolTip)("_toolTip").ToolTipTitle)
+        Assert.EndsWith("No fee will be applied.", Box(Of ToolTip)("_toolTip").GetToolTip(bold))
     End Sub
 
 #End Region
