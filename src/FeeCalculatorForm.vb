@@ -153,7 +153,7 @@ Partial Public Class FeeCalculatorForm
                     Convert.ToInt32(cmb.SelectedItem) 'If the value is a number execute, if not go to catch block and look for the given item.
                     install = DirectCast(_settingsStore.SecondaryValues(CharCodeConverter.SizeInstallFeeKey), Decimal) * Convert.ToInt16(cmb.SelectedItem)
                     insert = DirectCast(_settingsStore.SecondaryValues(CharCodeConverter.SizeInsertFeeKey), Decimal) * Convert.ToInt16(cmb.SelectedItem)
-                Catch generatedExceptionName As FormatException
+                Catch ex As FormatException
                     Select Case cmb.SelectedItem.ToString()
                         Case CharCodeConverter.SuperSizeItemName
                             install = DirectCast(_settingsStore.SecondaryValues(CharCodeConverter.SuperSizeInstallFeeKey), Decimal)
@@ -177,7 +177,7 @@ Partial Public Class FeeCalculatorForm
                         ' Both fee parts are optional. A feature with neither key gets a tooltip
                         ' with an empty message.
                         If _settingsStore.SecondaryValues.ContainsKey(itemName & CharCodeConverter.AdditionalFeeSuffix) Then
-                            value = CharCodeConverter.AdditionalFeeCaption & String.Format(CharCodeConverter.AdditionalFeeFormat, _settingsStore.SecondaryValues(itemName & "ADDITIONAL"))
+                            value = CharCodeConverter.AdditionalFeeCaption & String.Format(CharCodeConverter.AdditionalFeeFormat, _settingsStore.SecondaryValues(itemName & CharCodeConverter.AdditionalFeeSuffix))
                         End If
                         If _settingsStore.SecondaryValues.ContainsKey(itemName & CharCodeConverter.InsertionFeeSuffix) Then
                             value = value & CharCodeConverter.InsertionFeeCaption & String.Format(CharCodeConverter.InsertionFeeFormat, _settingsStore.SecondaryValues(itemName & CharCodeConverter.InsertionFeeKeySuffix))
@@ -194,7 +194,7 @@ Partial Public Class FeeCalculatorForm
     ''' Updates the picture fee information from the stored fee values.
     ''' </summary>
     Public Sub RefreshPictureFees()
-        _pictureFeesLabel.Text = CharCodeConverter.PictureFeesPrefix & DirectCast(_settingsStore.PrimaryValues("picturePresentationFee"), Decimal) & CharCodeConverter.PictureFeesSeparator & DirectCast(_settingsStore.PrimaryValues("freePictureLimit"), Decimal) & CharCodeConverter.PictureFeesSuffix
+        _pictureFeesLabel.Text = CharCodeConverter.PictureFeesPrefix & DirectCast(_settingsStore.PrimaryValues(CharCodeConverter.PicturePriceKey), Decimal) & CharCodeConverter.PictureFeesSeparator & DirectCast(_settingsStore.PrimaryValues(CharCodeConverter.FreePicturesKey), Decimal) & CharCodeConverter.PictureFeesSuffix
         ' This reruns the cost label handler so it picks up the new store values without the
         ' picture count changing.
         numberOfPictures_ValueChanged(Me, New EventArgs())
@@ -265,7 +265,7 @@ Partial Public Class FeeCalculatorForm
                 listingFee = Decimal.Parse(listingFeeCalTextBox.Text)
                 listingFeeCalTextBox.Text = FormatAsCurrency(listingFee)
             Else
-                listingFeeCalTextBox.Text = Convert.ToString(FormatAsCurrency(listingFee))
+                listingFeeCalTextBox.Text = FormatAsCurrency(listingFee)
             End If
 
             ' Fees which are charged by extra features,
@@ -383,7 +383,7 @@ Partial Public Class FeeCalculatorForm
             End If
 
             ' eBay charges for extra features activated by the auctioneers along with the listing fee's
-            extraFeaturesCalTextBox.Text = Convert.ToString(FormatAsCurrency(extraFeatures + pictureFees))
+            extraFeaturesCalTextBox.Text = FormatAsCurrency(extraFeatures + pictureFees)
 
             ' The final value fee is applied on the winning bid
             If _isItemSold Then
@@ -404,26 +404,26 @@ Partial Public Class FeeCalculatorForm
                 End If
             End If
 
-            finalValueFeeCalTextBox.Text = Convert.ToString(FormatAsCurrency(finalValueFee))
-            postageAmountCalTextBox.Text = Convert.ToString(FormatAsCurrency(PostageFee))
+            finalValueFeeCalTextBox.Text = FormatAsCurrency(finalValueFee)
+            postageAmountCalTextBox.Text = FormatAsCurrency(PostageFee)
 
             ' Total fees that will be charged by eBay
             '   includes listing fee, final value fee, the cost of
             '   extra features and the postage
             totalFees = listingFee + finalValueFee + extraFeatures + pictureFees + PostageFee
 
-            totalEbayFeesCalTextBox.Text = Convert.ToString(FormatAsCurrency(totalFees))
+            totalEbayFeesCalTextBox.Text = FormatAsCurrency(totalFees)
 
             ' An unsold item earns nothing, so the net result is minus the total fees. For
             ' example, fees of 1.50 show as -1.50.
             If Not _isItemSold Then
-                grossProfitCalTextBox.Text = Convert.ToString(FormatAsCurrency(0))
+                grossProfitCalTextBox.Text = FormatAsCurrency(0)
                 ' The amount user gets after deducting eBay fees from the profit 
-                netProfitCalTextBox.Text = Convert.ToString(FormatAsCurrency(0 - totalFees))
+                netProfitCalTextBox.Text = FormatAsCurrency(0 - totalFees)
             Else
-                grossProfitCalTextBox.Text = Convert.ToString(FormatAsCurrency(StartingAmount * _numberOfItems.Value))
+                grossProfitCalTextBox.Text = FormatAsCurrency(StartingAmount * _numberOfItems.Value)
                 ' The amount user gets after deducting eBay fees from the profit
-                netProfitCalTextBox.Text = Convert.ToString(FormatAsCurrency(StartingAmount * _numberOfItems.Value - totalFees))
+                netProfitCalTextBox.Text = FormatAsCurrency(StartingAmount * _numberOfItems.Value - totalFees)
             End If
         End If
     End Sub
@@ -435,17 +435,17 @@ Partial Public Class FeeCalculatorForm
     ''' </summary>
     Private Sub UnSelectAllCheckBoxes(ByVal sender As Object, ByVal e As EventArgs)
         'Resets extra features to unchecked state.
-        For Each frm As Control In Controls
-            If TypeOf frm Is GroupBox Then
-                For Each frm1 As Control In frm.Controls
-                    Dim ctrl As CheckBox = TryCast(frm1, CheckBox)
-                    If frm1 IsNot Nothing Then
-                        If ctrl IsNot Nothing Then
-                            ctrl.Checked = False
+        For Each box As Control In Controls
+            If TypeOf box Is GroupBox Then
+                For Each ctrl As Control In box.Controls
+                    Dim chk As CheckBox = TryCast(ctrl, CheckBox)
+                    If ctrl IsNot Nothing Then
+                        If chk IsNot Nothing Then
+                            chk.Checked = False
                         End If
                     End If
-                    If TypeOf frm1 Is TextBox Then
-                        frm1.Text = String.Format(CharCodeConverter.ClearedTextFormat, 0)
+                    If TypeOf ctrl Is TextBox Then
+                        ctrl.Text = String.Format(CharCodeConverter.ClearedTextFormat, 0)
                     End If
                 Next
             End If
