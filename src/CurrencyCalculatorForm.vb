@@ -33,8 +33,7 @@ Partial Public Class CurrencyCalculatorForm
     End Function
     Private Sub CalculateButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim fees As Decimal
-        Dim flag As Boolean = Me.ValidateAmount()
-        If Not flag Then
+        If Not Me.ValidateAmount() Then
             MessageBox.Show(CharCodeConverter.ឨ, CharCodeConverter.ឪ, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
             ' Fee is price times the rate for the chosen sales tier plus the currency's fixed fee,
@@ -42,12 +41,10 @@ Partial Public Class CurrencyCalculatorForm
             ' selected first, since SelectedIndex indexes commissionRates and only a currency
             ' change fills the rates.
             fees = Me.Amount * Me.commissionRates(monthlySalesComboBox.SelectedIndex) + Me.fixedPaymentFee
-            flag = Not Me.includeConversionFeeCheckBox.Checked
             ' Conversion adds 2.5% of the price on top, e.g. 100 adds 2.50.
-            If Not flag Then fees += Me.Amount * New Decimal(0.025)
-            flag = Not Me.includeReductionFeeCheckBox.Checked
+            If Me.includeConversionFeeCheckBox.Checked Then fees += Me.Amount * 0.025D
             ' The reduction takes off a flat 0.005, not a share of the price.
-            If Not flag Then fees -= New Decimal(0.005)
+            If Me.includeReductionFeeCheckBox.Checked Then fees -= 0.005D
             Me.totalPayPalFeesCalTextBox.Text = FormatAmount(fees)
             Me.grossProfitCalTextBox.Text = FormatAmount(Me.Amount)
             Me.netProfitCalTextBox.Text = FormatAmount(Me.Amount - fees)
@@ -60,22 +57,20 @@ Partial Public Class CurrencyCalculatorForm
         ' Unchecked on every currency change so an earlier choice never carries into a currency
         ' where the box is disabled.
         Me.includeConversionFeeCheckBox.Checked = False
-        Dim parentControl, childControl As Control
-        Dim flag As Boolean = String.Equals(Convert.ToString(Me.sourceCurrencyComboBox.SelectedItem), CharCodeConverter.ឬ)
-        If Not flag Then
+        If Not String.Equals(Convert.ToString(Me.sourceCurrencyComboBox.SelectedItem), CharCodeConverter.ឬ) Then
             ' Rates fall by 0.5 points per higher tier; the matched currency gets the whole table
             ' 0.5 points lower.
-            Me.commissionRates(0) = New Decimal(0.039)
-            Me.commissionRates(1) = New Decimal(0.034)
-            Me.commissionRates(2) = New Decimal(0.029)
-            Me.commissionRates(3) = New Decimal(0.024)
-            Me.commissionRates(4) = New Decimal(0.019)
+            Me.commissionRates(0) = 0.039D
+            Me.commissionRates(1) = 0.034D
+            Me.commissionRates(2) = 0.029D
+            Me.commissionRates(3) = 0.024D
+            Me.commissionRates(4) = 0.019D
         Else
-            Me.commissionRates(0) = New Decimal(0.034)
-            Me.commissionRates(1) = New Decimal(0.029)
-            Me.commissionRates(2) = New Decimal(0.024)
-            Me.commissionRates(3) = New Decimal(0.019)
-            Me.commissionRates(4) = New Decimal(0.014)
+            Me.commissionRates(0) = 0.034D
+            Me.commissionRates(1) = 0.029D
+            Me.commissionRates(2) = 0.024D
+            Me.commissionRates(3) = 0.019D
+            Me.commissionRates(4) = 0.014D
         End If
         Dim selectedCurrency As String = Convert.ToString(Me.sourceCurrencyComboBox.SelectedItem)
         Select Case selectedCurrency
@@ -84,44 +79,39 @@ Partial Public Class CurrencyCalculatorForm
             Case Else
                 Me.includeConversionFeeCheckBox.Enabled = True
         End Select
-        selectedCurrency = Convert.ToString(Me.sourceCurrencyComboBox.SelectedItem)
         Select Case selectedCurrency
             Case CharCodeConverter.ឰ
                 Me.includeReductionFeeCheckBox.Checked = True
             Case Else
                 Me.includeReductionFeeCheckBox.Checked = False
         End Select
-        selectedCurrency = Convert.ToString(Me.sourceCurrencyComboBox.SelectedItem)
         Select Case selectedCurrency
             Case CharCodeConverter.ឲ
                 Me.currencySymbol = "$"
-                Me.fixedPaymentFee = New Decimal(0.4)
+                Me.fixedPaymentFee = 0.4D
             Case CharCodeConverter.ad
                 Me.currencySymbol = "$"
-                Me.fixedPaymentFee = New Decimal(0.55)
+                Me.fixedPaymentFee = 0.55D
             Case CharCodeConverter.af
                 Me.currencySymbol = CharCodeConverter.an
-                Me.fixedPaymentFee = New Decimal(0.35)
+                Me.fixedPaymentFee = 0.35D
             Case CharCodeConverter.ah
                 Me.currencySymbol = CharCodeConverter.ap
-                Me.fixedPaymentFee = New Decimal(40)
+                Me.fixedPaymentFee = 40D
             Case CharCodeConverter.aj
                 Me.currencySymbol = CharCodeConverter.ar
-                Me.fixedPaymentFee = New Decimal(0.2)
+                Me.fixedPaymentFee = 0.2D
             Case CharCodeConverter.al
                 Me.currencySymbol = "$"
-                Me.fixedPaymentFee = New Decimal(0.3)
+                Me.fixedPaymentFee = 0.3D
         End Select
         ' Only labels one level inside a group box and whose name contains the marker get the
         ' symbol; labels placed directly on the form are skipped.
-        For Each parentControl In Me.Controls
-            flag = Not TypeOf parentControl Is GroupBox
-            If Not flag Then
-                For Each childControl In parentControl.Controls
-                    flag = Not TypeOf childControl Is Label
-                    If Not flag Then
-                        flag = Not childControl.Name.Contains(CharCodeConverter.au)
-                        If Not flag Then
+        For Each parentControl As Control In Me.Controls
+            If TypeOf parentControl Is GroupBox Then
+                For Each childControl As Control In parentControl.Controls
+                    If TypeOf childControl Is Label Then
+                        If childControl.Name.Contains(CharCodeConverter.au) Then
                             childControl.Text = Me.currencySymbol
                         End If
                     End If
@@ -131,16 +121,12 @@ Partial Public Class CurrencyCalculatorForm
     End Sub
     Private Sub NetProfitCalTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Positive net is green, negative red, and exactly zero clears the colour.
-        Dim flag As Boolean = Not Decimal.Parse(Me.netProfitCalTextBox.Text) > 0
-        If Not flag Then
+        If Decimal.Parse(Me.netProfitCalTextBox.Text) > 0 Then
             Me.netProfitCalTextBox.BackColor = Color.LightGreen
+        ElseIf Decimal.Parse(Me.netProfitCalTextBox.Text) < 0 Then
+            Me.netProfitCalTextBox.BackColor = Color.Tomato
         Else
-            flag = Not Decimal.Parse(Me.netProfitCalTextBox.Text) < 0
-            If Not flag Then
-                Me.netProfitCalTextBox.BackColor = Color.Tomato
-            Else
-                Me.netProfitCalTextBox.BackColor = Color.Empty
-            End If
+            Me.netProfitCalTextBox.BackColor = Color.Empty
         End If
     End Sub
     Private Sub PriceNumericUpDown_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
