@@ -1,4 +1,4 @@
-#Region " Cnfiguration Form "
+#Region " Configuration Form "
 
 Partial Public Class SettingsForm
 
@@ -104,15 +104,15 @@ Partial Public Class SettingsForm
         End Set
     End Property
 
-    Public Sub SetRegistryValue(ByVal keyname As String, ByVal value As Integer)
-        SettingsKey.SetValue(keyname, value, Microsoft.Win32.RegistryValueKind.DWord)
+    Public Sub SetRegistryValue(ByVal valueName As String, ByVal value As Integer)
+        SettingsKey.SetValue(valueName, value, Microsoft.Win32.RegistryValueKind.DWord)
     End Sub
 
-    Public Function GetRegistryValue(ByVal keyname As String, ByVal valueifnonexistant As Integer) As Object
-        If CInt(SettingsKey.GetValue(keyname, CInt(2))) = 2 Then
-            SetRegistryValue(keyname, valueifnonexistant)
+    Public Function GetRegistryValue(ByVal valueName As String, ByVal defaultValue As Integer) As Object
+        If CInt(SettingsKey.GetValue(valueName, 2)) = 2 Then
+            SetRegistryValue(valueName, defaultValue)
         End If
-        Return (SettingsKey.GetValue(keyname, 0, Microsoft.Win32.RegistryValueOptions.DoNotExpandEnvironmentNames))
+        Return SettingsKey.GetValue(valueName, 0, Microsoft.Win32.RegistryValueOptions.DoNotExpandEnvironmentNames)
     End Function
 
     Private Sub AdjustScale_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
