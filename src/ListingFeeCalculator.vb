@@ -12,16 +12,14 @@ Public NotInheritable Class ListingFeeCalculator
 
 #Region " Class Constructor "
 
-    Public Sub New(ByVal vListingType As String, ByVal vListingDuration As String, ByVal vFinalPrice As Decimal, ByVal vProductPrice As Decimal, ByVal vIsUsingsPayPal As Boolean, ByVal vListingSearchTotal As Integer, ByVal vStartOfListingPrice As Decimal, ByVal vListingHasGalleryImage As Boolean)
+    Public Sub New(ByVal vListingType As String, ByVal vListingDuration As String, ByVal vFinalPrice As Decimal, ByVal vProductPrice As Decimal, ByVal vIsUsingPayPal As Boolean, ByVal vItemCount As Integer, ByVal vStartOfListingPrice As Decimal, ByVal vListingHasGalleryImage As Boolean)
         m_ListingType = vListingType
         m_ListingDuration = vListingDuration
         m_FinalPrice = vFinalPrice
         m_ProductPrice = vProductPrice
-        m_IsUsingsPayPal = vIsUsingsPayPal
-        m_ListingSearchTotal = vListingSearchTotal
-        ' The start price passed in is stored here, and every band in this class that tests
-        ' m_InsertionFee is testing that start price.
-        m_InsertionFee = vStartOfListingPrice
+        m_IsUsingPayPal = vIsUsingPayPal
+        m_ItemCount = vItemCount
+        m_StartOfListingPrice = vStartOfListingPrice
         m_HasGalleryImage = vListingHasGalleryImage
     End Sub
 
@@ -38,11 +36,11 @@ Public NotInheritable Class ListingFeeCalculator
 
     Private ReadOnly m_ProductPrice As Decimal
 
-    Private ReadOnly m_IsUsingsPayPal As Boolean
+    Private ReadOnly m_IsUsingPayPal As Boolean
 
-    Private ReadOnly m_ListingSearchTotal As Integer
+    Private ReadOnly m_ItemCount As Integer
 
-    Private ReadOnly m_InsertionFee As Decimal
+    Private ReadOnly m_StartOfListingPrice As Decimal
 
     Private ReadOnly m_HasGalleryImage As Boolean
 
@@ -72,8 +70,8 @@ Public NotInheritable Class ListingFeeCalculator
     ''' Math.Round with no MidpointRounding argument rounds halves to even, so 1.125 gives 1.12 and
     ''' 1.135 gives 1.14.
     ''' </summary>
-    Private Shared Function RoundMe(ByVal MyData As Decimal) As Decimal
-        Return Math.Round(MyData, 2)
+    Private Shared Function RoundToTwoPlaces(ByVal value As Decimal) As Decimal
+        Return Math.Round(value, 2)
     End Function
 
 #End Region
@@ -99,32 +97,32 @@ Public NotInheritable Class ListingFeeCalculator
                             ' Values that fall between bands, such as 99.995, and values of zero
                             ' or below match no branch and leave ListingFee unchanged. The same
                             ' holds for every banded chain in this class.
-                            If m_InsertionFee >= 100 Then
+                            If m_StartOfListingPrice >= 100 Then
                                 ListingFee = 0.1D
-                            ElseIf m_InsertionFee >= 30 And m_InsertionFee <= 99.99D Then
+                            ElseIf m_StartOfListingPrice >= 30 And m_StartOfListingPrice <= 99.99D Then
                                 ListingFee = 0.1D
-                            ElseIf m_InsertionFee >= 15 And m_InsertionFee <= 29.99D Then
+                            ElseIf m_StartOfListingPrice >= 15 And m_StartOfListingPrice <= 29.99D Then
                                 ListingFee = 0.1D
-                            ElseIf m_InsertionFee >= 5 And m_InsertionFee <= 14.99D Then
+                            ElseIf m_StartOfListingPrice >= 5 And m_StartOfListingPrice <= 14.99D Then
                                 ListingFee = 0.1D
-                            ElseIf m_InsertionFee >= 1 And m_InsertionFee <= 4.99D Then
+                            ElseIf m_StartOfListingPrice >= 1 And m_StartOfListingPrice <= 4.99D Then
                                 ListingFee = 0.1D
-                            ElseIf m_InsertionFee >= 0.01D And m_InsertionFee <= 0.99D Then
+                            ElseIf m_StartOfListingPrice >= 0.01D And m_StartOfListingPrice <= 0.99D Then
                                 ListingFee = 0.1D
                             End If
 
                         Case ListingDuration.tenDay
-                            If m_InsertionFee >= 100 Then
+                            If m_StartOfListingPrice >= 100 Then
                                 ListingFee = 0.1D
-                            ElseIf m_InsertionFee >= 30 And m_InsertionFee <= 99.99D Then
+                            ElseIf m_StartOfListingPrice >= 30 And m_StartOfListingPrice <= 99.99D Then
                                 ListingFee = 0.1D
-                            ElseIf m_InsertionFee >= 15 And m_InsertionFee <= 29.99D Then
+                            ElseIf m_StartOfListingPrice >= 15 And m_StartOfListingPrice <= 29.99D Then
                                 ListingFee = 0.1D
-                            ElseIf m_InsertionFee >= 5 And m_InsertionFee <= 14.99D Then
+                            ElseIf m_StartOfListingPrice >= 5 And m_StartOfListingPrice <= 14.99D Then
                                 ListingFee = 0.1D
-                            ElseIf m_InsertionFee >= 1 And m_InsertionFee <= 4.99D Then
+                            ElseIf m_StartOfListingPrice >= 1 And m_StartOfListingPrice <= 4.99D Then
                                 ListingFee = 0.1D
-                            ElseIf m_InsertionFee >= 0.01D And m_InsertionFee <= 0.99D Then
+                            ElseIf m_StartOfListingPrice >= 0.01D And m_StartOfListingPrice <= 0.99D Then
                                 ListingFee = 0.05D
                             End If
                     End Select
@@ -142,32 +140,32 @@ Public NotInheritable Class ListingFeeCalculator
                     End If
 
                 Case ListingType.FixedPrice
-                    If m_InsertionFee >= 100 Then
+                    If m_StartOfListingPrice >= 100 Then
                         ListingFee = 2D
-                    ElseIf m_InsertionFee >= 30 And m_InsertionFee <= 99.99D Then
+                    ElseIf m_StartOfListingPrice >= 30 And m_StartOfListingPrice <= 99.99D Then
                         ListingFee = 1.5D
-                    ElseIf m_InsertionFee >= 15 And m_InsertionFee <= 29.99D Then
+                    ElseIf m_StartOfListingPrice >= 15 And m_StartOfListingPrice <= 29.99D Then
                         ListingFee = 0.75D
-                    ElseIf m_InsertionFee >= 5 And m_InsertionFee <= 14.99D Then
+                    ElseIf m_StartOfListingPrice >= 5 And m_StartOfListingPrice <= 14.99D Then
                         ListingFee = 0.35D
-                    ElseIf m_InsertionFee >= 1 And m_InsertionFee <= 4.99D Then
+                    ElseIf m_StartOfListingPrice >= 1 And m_StartOfListingPrice <= 4.99D Then
                         ListingFee = 0.2D
-                    ElseIf m_InsertionFee >= 0.01D And m_InsertionFee <= 0.99D Then
+                    ElseIf m_StartOfListingPrice >= 0.01D And m_StartOfListingPrice <= 0.99D Then
                         ListingFee = 0.15D
                     End If
 
                 Case ListingType.BestOffer
-                    If m_InsertionFee >= 100 Then
+                    If m_StartOfListingPrice >= 100 Then
                         ListingFee = 2D
-                    ElseIf m_InsertionFee >= 30 And m_InsertionFee <= 99.99D Then
+                    ElseIf m_StartOfListingPrice >= 30 And m_StartOfListingPrice <= 99.99D Then
                         ListingFee = 1.5D
-                    ElseIf m_InsertionFee >= 15 And m_InsertionFee <= 29.99D Then
+                    ElseIf m_StartOfListingPrice >= 15 And m_StartOfListingPrice <= 29.99D Then
                         ListingFee = 0.75D
-                    ElseIf m_InsertionFee >= 5 And m_InsertionFee <= 14.99D Then
+                    ElseIf m_StartOfListingPrice >= 5 And m_StartOfListingPrice <= 14.99D Then
                         ListingFee = 0.35D
-                    ElseIf m_InsertionFee >= 1 And m_InsertionFee <= 4.99D Then
+                    ElseIf m_StartOfListingPrice >= 1 And m_StartOfListingPrice <= 4.99D Then
                         ListingFee = 0.2D
-                    ElseIf m_InsertionFee >= 0.01D And m_InsertionFee <= 0.99D Then
+                    ElseIf m_StartOfListingPrice >= 0.01D And m_StartOfListingPrice <= 0.99D Then
                         ListingFee = 0.15D
                     End If
             End Select
@@ -198,10 +196,10 @@ Public NotInheritable Class ListingFeeCalculator
             OptionFees += 2D
         ElseIf m_ListingType = ListingType.Property Then
             OptionFees += 3D
-        ElseIf m_InsertionFee >= 5000 Then
+        ElseIf m_StartOfListingPrice >= 5000 Then
             OptionFees += 100D
-        ElseIf m_InsertionFee >= 50D And m_InsertionFee <= 4999.99D Then
-            OptionFees += m_InsertionFee * 0.02D
+        ElseIf m_StartOfListingPrice >= 50D And m_StartOfListingPrice <= 4999.99D Then
+            OptionFees += m_StartOfListingPrice * 0.02D
         End If
 
     End Sub
@@ -214,64 +212,64 @@ Public NotInheritable Class ListingFeeCalculator
         ' including a doubled or overridden value. Unmatched cases leave it as it was.
         Select Case m_ListingType
             Case ListingType.Auction
-                ' A start price of 0.99 or less gives 0.05 whatever m_ListingSearchTotal is. A
+                ' A start price of 0.99 or less gives 0.05 whatever m_ItemCount is. A
                 ' total of 1 or less with a higher price sets nothing.
-                If m_InsertionFee <= 0.99D Then
+                If m_StartOfListingPrice <= 0.99D Then
                     ListingFee = 0.05D
-                ElseIf m_ListingSearchTotal >= 51D Then
+                ElseIf m_ItemCount >= 51 Then
                     ListingFee = 3D
-                ElseIf m_ListingSearchTotal >= 41D And m_ListingSearchTotal <= 50D Then
+                ElseIf m_ItemCount >= 41 And m_ItemCount <= 50 Then
                     ListingFee = 2.5D
-                ElseIf m_ListingSearchTotal >= 31D And m_ListingSearchTotal <= 40D Then
+                ElseIf m_ItemCount >= 31 And m_ItemCount <= 40 Then
                     ListingFee = 2D
-                ElseIf m_ListingSearchTotal >= 21D And m_ListingSearchTotal <= 30D Then
+                ElseIf m_ItemCount >= 21 And m_ItemCount <= 30 Then
                     ListingFee = 1.5D
-                ElseIf m_ListingSearchTotal >= 11D And m_ListingSearchTotal <= 20D Then
+                ElseIf m_ItemCount >= 11 And m_ItemCount <= 20 Then
                     ListingFee = 1D
-                ElseIf m_ListingSearchTotal >= 6 And m_ListingSearchTotal <= 10 Then
+                ElseIf m_ItemCount >= 6 And m_ItemCount <= 10 Then
                     ListingFee = 0.5D
-                ElseIf m_ListingSearchTotal >= 2 And m_ListingSearchTotal <= 5 Then
+                ElseIf m_ItemCount >= 2 And m_ItemCount <= 5 Then
                     ListingFee = 0.25D
                 End If
 
             Case ListingType.FixedPrice
                 ' The band is chosen on total times start price. For example, 4 × 7.50 = 30 falls
                 ' in the 1.50 band.
-                If m_ListingSearchTotal * m_InsertionFee >= 100 Then
+                If m_ItemCount * m_StartOfListingPrice >= 100 Then
                     ListingFee = 3D
-                ElseIf m_ListingSearchTotal * m_InsertionFee >= 30 And m_ListingSearchTotal * m_InsertionFee <= 99.99D Then
+                ElseIf m_ItemCount * m_StartOfListingPrice >= 30 And m_ItemCount * m_StartOfListingPrice <= 99.99D Then
                     ListingFee = 1.5D
-                ElseIf m_ListingSearchTotal * m_InsertionFee >= 15 And m_ListingSearchTotal * m_InsertionFee <= 29.99D Then
+                ElseIf m_ItemCount * m_StartOfListingPrice >= 15 And m_ItemCount * m_StartOfListingPrice <= 29.99D Then
                     ListingFee = 0.75D
-                ElseIf m_ListingSearchTotal * m_InsertionFee >= 5 And m_ListingSearchTotal * m_InsertionFee <= 14.99D Then
+                ElseIf m_ItemCount * m_StartOfListingPrice >= 5 And m_ItemCount * m_StartOfListingPrice <= 14.99D Then
                     ListingFee = 0.35D
-                ElseIf m_ListingSearchTotal * m_InsertionFee >= 1 And m_ListingSearchTotal * m_InsertionFee <= 4.99D Then
+                ElseIf m_ItemCount * m_StartOfListingPrice >= 1 And m_ItemCount * m_StartOfListingPrice <= 4.99D Then
                     ListingFee = 0.2D
-                ElseIf m_ListingSearchTotal * m_InsertionFee >= 0.01D And m_ListingSearchTotal * m_InsertionFee <= 0.99D Then
+                ElseIf m_ItemCount * m_StartOfListingPrice >= 0.01D And m_ItemCount * m_StartOfListingPrice <= 0.99D Then
                     ListingFee = 0.15D
                 End If
 
             Case ListingType.BestOffer
                 ' Only seven- and ten-day durations are charged here.
                 If m_ListingDuration = ListingDuration.sevenDay OrElse m_ListingDuration = ListingDuration.tenDay Then
-                    If m_ListingSearchTotal * m_InsertionFee >= 100 Then
+                    If m_ItemCount * m_StartOfListingPrice >= 100 Then
                         ListingFee = 3D
-                    ElseIf m_ListingSearchTotal * m_InsertionFee >= 30 And m_ListingSearchTotal * m_InsertionFee <= 99.99D Then
+                    ElseIf m_ItemCount * m_StartOfListingPrice >= 30 And m_ItemCount * m_StartOfListingPrice <= 99.99D Then
                         ListingFee = 1.5D
-                    ElseIf m_ListingSearchTotal * m_InsertionFee >= 15 And m_ListingSearchTotal * m_InsertionFee <= 29.99D Then
+                    ElseIf m_ItemCount * m_StartOfListingPrice >= 15 And m_ItemCount * m_StartOfListingPrice <= 29.99D Then
                         ListingFee = 0.75D
-                    ElseIf m_ListingSearchTotal * m_InsertionFee >= 5 And m_ListingSearchTotal * m_InsertionFee <= 14.99D Then
+                    ElseIf m_ItemCount * m_StartOfListingPrice >= 5 And m_ItemCount * m_StartOfListingPrice <= 14.99D Then
                         ListingFee = 0.35D
-                    ElseIf m_ListingSearchTotal * m_InsertionFee >= 1 And m_ListingSearchTotal * m_InsertionFee <= 4.99D Then
+                    ElseIf m_ItemCount * m_StartOfListingPrice >= 1 And m_ItemCount * m_StartOfListingPrice <= 4.99D Then
                         ListingFee = 0.2D
-                    ElseIf m_ListingSearchTotal * m_InsertionFee >= 0.01D And m_ListingSearchTotal * m_InsertionFee <= 0.99D Then
+                    ElseIf m_ItemCount * m_StartOfListingPrice >= 0.01D And m_ItemCount * m_StartOfListingPrice <= 0.99D Then
                         ListingFee = 0.15D
                     End If
                 End If
 
             Case ListingType.Property
                 ' The fee is 35 per unit, so a total of 3 gives 105.
-                ListingFee = 35 * m_ListingSearchTotal
+                ListingFee = 35 * m_ItemCount
 
             Case ListingType.Motors
                 If m_ListingDuration = ListingDuration.oneDay Then
@@ -279,7 +277,7 @@ Public NotInheritable Class ListingFeeCalculator
                 ElseIf m_ListingDuration = ListingDuration.threeDay Then
                     ' A one-day listing is a flat 8, while three-day is 8 per unit. Other
                     ' durations keep the earlier value.
-                    ListingFee = 8 * m_ListingSearchTotal
+                    ListingFee = 8 * m_ItemCount
                 End If
 
             Case ListingType.PropertyAd
@@ -309,7 +307,7 @@ Public NotInheritable Class ListingFeeCalculator
 
         End If
 
-        If pictureShow <> False Then
+        If pictureShow Then
             Select Case m_ListingType
                 Case ListingType.Auction
                     ImageFees += CType(priceHashTable(Fees.PictureShowAuction), Decimal)
@@ -318,7 +316,7 @@ Public NotInheritable Class ListingFeeCalculator
             End Select
         End If
 
-        If superSizeImage <> False Then
+        If superSizeImage Then
             Select Case m_ListingType
                 Case ListingType.Auction
                     ImageFees += CType(priceHashTable(Fees.SuperSizeImageAuction), Decimal)
@@ -333,7 +331,7 @@ Public NotInheritable Class ListingFeeCalculator
     ' Calculate Featured Fees
     Public Sub CalculateFeaturedFees(ByVal bold As Boolean, ByVal isBuyItNow As Boolean, ByVal featuredPlusCategory As String, ByVal gallery As Boolean, ByVal galleryNormal As Boolean, ByVal galleryFeatured As Boolean, ByVal galleryPlus As Boolean, ByVal scheduledListings As Boolean, ByVal highlight As Boolean, ByVal itemSubtitle As Boolean, ByVal listingDesigner As Boolean, ByVal listingDesignerUsingTurboLister As Boolean, ByVal listingInTwoCategories As Boolean, ByVal priceHashTable As System.Collections.Hashtable)
 
-        If bold <> False Then
+        If bold Then
 
             If m_ListingType = ListingType.Auction Then
                 FeatureFees += CType(priceHashTable(Fees.BoldPrice), Decimal)
@@ -344,7 +342,7 @@ Public NotInheritable Class ListingFeeCalculator
 
         ' The band comes from the final price. Prices between bands, such as 29.995, and prices of
         ' zero or below add nothing.
-        If isBuyItNow <> False Then
+        If isBuyItNow Then
             Select Case m_FinalPrice
                 Case Is >= 30D
                     FeatureFees += 0.25D
@@ -360,7 +358,7 @@ Public NotInheritable Class ListingFeeCalculator
         ' The category fee reads the ASE keys without PayPal and the Gallery keys with it.
         ' musicInstruments is only priced here and musicCDVinyl only in the PayPal branch. A
         ' category string that matches no constant adds nothing.
-        If m_IsUsingsPayPal = False Then
+        If m_IsUsingPayPal = False Then
             Select Case featuredPlusCategory
                 Case FeaturedPlusCategories.anitiquesArt
                     FeatureFees += CType(priceHashTable(Fees.ASEArtAnt), Decimal)
@@ -404,16 +402,16 @@ Public NotInheritable Class ListingFeeCalculator
             End Select
         End If
 
-        If gallery <> False Then
+        If gallery Then
             ' Only one gallery option is charged, checked in this order: normal, then featured,
             ' then plus.
-            If galleryNormal <> False Then
+            If galleryNormal Then
                 FeatureFees += CType(priceHashTable(Fees.Gallery), Decimal)
             Else
-                If galleryFeatured <> False Then
+                If galleryFeatured Then
                     FeatureFees += CType(priceHashTable(Fees.GalleryFeatured), Decimal)
                 Else
-                    If galleryPlus <> False Then
+                    If galleryPlus Then
                         If m_ListingType = ListingType.Auction Then
                             FeatureFees += CType(priceHashTable(Fees.GalleryPlusAuction), Decimal)
                         Else
@@ -424,7 +422,7 @@ Public NotInheritable Class ListingFeeCalculator
             End If
         End If
 
-        If highlight <> False Then
+        If highlight Then
             If m_ListingType = ListingType.Auction Then
                 FeatureFees += CType(priceHashTable(Fees.HightLightAuction), Decimal)
             Else
@@ -432,7 +430,7 @@ Public NotInheritable Class ListingFeeCalculator
             End If
         End If
 
-        If itemSubtitle <> False Then
+        If itemSubtitle Then
             If m_ListingType = ListingType.Auction Then
                 FeatureFees += CType(priceHashTable(Fees.ItemSubtitleAuction), Decimal)
             Else
@@ -462,11 +460,11 @@ Public NotInheritable Class ListingFeeCalculator
         ' This must run after every other feature fee. It doubles the whole running FeatureFees,
         ' including anything added by earlier calls, and then takes one ScheduledListingsSecond
         ' price back off.
-        If listingInTwoCategories <> False Then
+        If listingInTwoCategories Then
             ' Because they are two listings double the Featured Fees
-            FeatureFees = (FeatureFees * 2D)
-            If scheduledListings <> False Then
-                FeatureFees = (FeatureFees - CType(priceHashTable(Fees.ScheduledListingsSecond), Decimal))
+            FeatureFees = FeatureFees * 2D
+            If scheduledListings Then
+                FeatureFees = FeatureFees - CType(priceHashTable(Fees.ScheduledListingsSecond), Decimal)
             End If
         End If
 
@@ -480,7 +478,7 @@ Public NotInheritable Class ListingFeeCalculator
     ''' </summary>
     Public Sub CalculatePayPalFees()
 
-        If m_IsUsingsPayPal Then
+        If m_IsUsingPayPal Then
             Select Case m_ListingType
                 Case ListingType.Auction
                     If m_ProductPrice >= 600D Then
@@ -533,7 +531,7 @@ Public NotInheritable Class ListingFeeCalculator
             ' total of 2. Anything already in ShippingFees before this call is also rounded and
             ' multiplied. A total of zero clears the fee. The branch without PayPal does neither
             ' step.
-            ShippingFees = RoundMe(ShippingFees) * m_ListingSearchTotal
+            ShippingFees = RoundToTwoPlaces(ShippingFees) * m_ItemCount
         Else
             Select Case m_ListingType
                 Case ListingType.FixedPrice
