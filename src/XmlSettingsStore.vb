@@ -58,30 +58,30 @@ Public NotInheritable Class XmlSettingsStore
         ' Write the category information
         writer.WriteStartElement(CharCodeConverter.CATEGORIES_ROOT)
         writer.WriteAttributeString(CharCodeConverter.COUNT_ATTRIBUTE, XmlConvert.ToString(Me.chtCategories.Count))
-        Dim ienCategories As System.Collections.IEnumerator = Me.chtCategories.Keys.GetEnumerator()
+        Dim ienKeys As System.Collections.IEnumerator = Me.chtCategories.Keys.GetEnumerator()
         Dim idx, count As Integer
 
         ' Write each in turn
         count = Me.chtCategories.Count
         For idx = 0 To count - 1
-            ienCategories.MoveNext()
+            ienKeys.MoveNext()
             ' Every stored value must be a boxed Decimal or this cast throws InvalidCastException.
-            writer.WriteElementString(ienCategories.Current.ToString, _
-                XmlConvert.ToString(DirectCast(Me.chtCategories(ienCategories.Current), Decimal)))
+            writer.WriteElementString(ienKeys.Current.ToString, _
+                XmlConvert.ToString(DirectCast(Me.chtCategories(ienKeys.Current), Decimal)))
         Next
         writer.WriteEndElement()
 
         ' Write the payment method information
         writer.WriteStartElement(CharCodeConverter.PAYMENTS_ROOT)
         writer.WriteAttributeString(CharCodeConverter.PAYMENT_COUNT_ATTRIBUTE, XmlConvert.ToString(Me.chtPayments.Count))
-        ienCategories = Me.chtPayments.Keys.GetEnumerator()
+        ienKeys = Me.chtPayments.Keys.GetEnumerator()
 
         ' Write each in turn
         count = Me.chtPayments.Count
         For idx = 0 To count - 1
-            ienCategories.MoveNext()
-            writer.WriteElementString(ienCategories.Current.ToString, _
-                XmlConvert.ToString(DirectCast(Me.chtPayments(ienCategories.Current), Decimal)))
+            ienKeys.MoveNext()
+            writer.WriteElementString(ienKeys.Current.ToString, _
+                XmlConvert.ToString(DirectCast(Me.chtPayments(ienKeys.Current), Decimal)))
         Next
         ' Closing the document also ends the open payments and root elements.
         writer.WriteEndDocument()
